@@ -339,7 +339,7 @@ Public Class Form1
         If zard = 100 Then
             ' Stopping the timer keeps the message from repeating every second.
             Timer2.Stop()
-            MsgBox("زرد بزنده شد", MsgBoxStyle.Exclamation, "زرد برنده")
+            MsgBox("زرد برنده شد", MsgBoxStyle.Exclamation, "زرد برنده")
             Button1.Enabled = False
             Button4.Enabled = False
             Button6.Enabled = False
