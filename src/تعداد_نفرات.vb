@@ -5,4 +5,10 @@ Public Class تعداد_نفرات
         Me.Hide()
         تاس.Show()
     End Sub
+
+    Private Sub تعداد_نفرات_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' This form lives until End, and Mono then finalizes it after GDI+ has shut down, where its
+        ' NumericUpDown cannot lay itself out.
+        GC.SuppressFinalize(Me)
+    End Sub
 End Class
