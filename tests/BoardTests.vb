@@ -76,35 +76,30 @@ Public Class BoardTests
         Next
     End Sub
 
-    <Fact>
-    Public Sub ALadderFootClimbsToItsTop()
+    ''' <summary>Lands each colour on a square that jumps; checks where it ends and what it shows.</summary>
+    Private Shared Sub AssertEachColourJumps(landed As Integer, reached As Integer, message As String, log As String)
         Dim board = NewBoard(4)
         For Each c In Colours(board)
-            SetSquare(board, c(1), 3)
+            SetSquare(board, c(1), landed)
             Using dialogs As New Dialogs()
-                Run(board, c(0), 3)
-                Assert.Equal({"پله"}, dialogs.Messages)
+                Run(board, c(0), landed)
+                Assert.Equal({message}, dialogs.Messages)
             End Using
-            Assert.Equal(39, Square(board, c(1)))
-            Assert.Equal(SquareAt(board, 39), c(2).Location)
-            Assert.Equal(c(4) & " : حرکت از خانه 1 به خانه 39 (با پله) ", LastLog(board))
+            Assert.Equal(reached, Square(board, c(1)))
+            Assert.Equal(SquareAt(board, reached), c(2).Location)
+            Assert.Equal(c(4) & log, LastLog(board))
         Next
     End Sub
 
     <Fact>
+    Public Sub ALadderFootClimbsToItsTop()
+        AssertEachColourJumps(3, 39, "پله", " : حرکت از خانه 1 به خانه 39 (با پله) ")
+    End Sub
+
+    <Fact>
     Public Sub ASnakeHeadSlidesToItsTailAndGoesNoFurther()
-        Dim board = NewBoard(4)
-        For Each c In Colours(board)
-            ' 96 slides to 78, the foot of a ladder, which is not climbed in the same move.
-            SetSquare(board, c(1), 96)
-            Using dialogs As New Dialogs()
-                Run(board, c(0), 96)
-                Assert.Equal({"مار"}, dialogs.Messages)
-            End Using
-            Assert.Equal(78, Square(board, c(1)))
-            Assert.Equal(SquareAt(board, 78), c(2).Location)
-            Assert.Equal(c(4) & " : سقوط از خانه 96 به خانه 78 (با مار) ", LastLog(board))
-        Next
+        ' 96 slides to 78, the foot of a ladder, which is not climbed in the same move.
+        AssertEachColourJumps(96, 78, "مار", " : سقوط از خانه 96 به خانه 78 (با مار) ")
     End Sub
 
     <Fact>
