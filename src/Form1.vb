@@ -71,7 +71,6 @@ Public Class Form1
                 End Select
 
             Next
-            Dim k As Integer = 0
             For k = 0 To 10
                 ' Ladder feet in ListBox3 pair with tops in ListBox4 by index k, and snake heads
                 ' in ListBox6 pair with tails in ListBox7. The loop reads index 10 of all four
@@ -155,7 +154,6 @@ Public Class Form1
                         PictureBox3.Top = ListBox2.Items.Item(i - 1)
                 End Select
             Next
-            Dim k As Integer = 0
             For k = 0 To 10
                 If mah2 = ListBox3.Items.Item(k) Then
                     MsgBox("پله")
@@ -227,7 +225,6 @@ Public Class Form1
                         PictureBox4.Top = ListBox2.Items.Item(i - 1)
                 End Select
             Next
-            Dim k As Integer = 0
             For k = 0 To 10
                 If mah3 = ListBox3.Items.Item(k) Then
                     MsgBox("پله")
@@ -290,7 +287,6 @@ Public Class Form1
                         PictureBox5.Top = ListBox2.Items.Item(i - 1)
                 End Select
             Next
-            Dim k As Integer = 0
             For k = 0 To 10
                 If mah4 = ListBox3.Items.Item(k) Then
                     MsgBox("پله")
